@@ -38,9 +38,9 @@ Public Class Form1
             Panel1.Location = New Point(0, 25)
             Panel1.Size = New Size(240, 280)
             ComboBox_주소.Location = New Point(0, 70)
-            btn_ref.Location = New Point(0, 25)
-            Btn_rev.Location = New Point(77, 25)
-            Btn_fwd.Location = New Point(156, 25)
+            btn_ref.Location = New Point(0, 0)
+            Btn_rev.Location = New Point(77, 0)
+            Btn_fwd.Location = New Point(156, 0)
         ElseIf Val(Screen.PrimaryScreen.Bounds.Width) = 480 Then
             Me.Location = New Point(0, 52)
 

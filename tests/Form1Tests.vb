@@ -81,11 +81,12 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub BrowsingButtonsWithNoPageDoNothing()
+    Public Sub BrowsingButtonsAreReachableAndWithNoPageDoNothing()
         Using form = Started()
             For Each name In {"btn_ref", "Btn_rev", "Btn_fwd"}
                 Dim button = Find(Of Button)(form, name)
                 Assert.True(HasClickHandler(button), name)
+                Assert.Same(button, form.GetChildAtPoint(New Drawing.Point(button.Left + button.Width \ 2, button.Top + button.Height \ 2)))
                 button.PerformClick()
                 Assert.Equal("garvorix.kr", form.Text)
             Next
