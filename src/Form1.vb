@@ -30,7 +30,7 @@ Public Class Form1
 
         ' Only widths of exactly 240 and 480 are adjusted. Any other width keeps the 480x750
         ' designer layout.
-        If Val(Screen.PrimaryScreen.Bounds.Width) = 240 Then
+        If Screen.PrimaryScreen.Bounds.Width = 240 Then
             Button_설명.Visible = False
             WebBrowser1.Location = New Point(0, 25)
             ' The browser sits under the 25-pixel button row and fills the 240-pixel width.
@@ -41,7 +41,7 @@ Public Class Form1
             btn_ref.Location = New Point(0, 0)
             Btn_rev.Location = New Point(77, 0)
             Btn_fwd.Location = New Point(156, 0)
-        ElseIf Val(Screen.PrimaryScreen.Bounds.Width) = 480 Then
+        ElseIf Screen.PrimaryScreen.Bounds.Width = 480 Then
             Me.Location = New Point(0, 52)
 
             Me.Size = New Size(480, 750)
