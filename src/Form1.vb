@@ -5,7 +5,7 @@ Public Class Form1
     End Sub
    
  
-    Private Sub Button_새로고침_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles btn_ref.KeyUp
+    Private Sub btn_ref_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles btn_ref.KeyUp
 
     End Sub
 
@@ -55,7 +55,7 @@ Public Class Form1
  
     End Sub
 
-    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_주소.SelectedIndexChanged
+    Private Sub ComboBox_주소_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_주소.SelectedIndexChanged
 
         ' Each Case string must match a label added in Form1_Load exactly. An unmatched label
         ' skips navigation, but the title is still set and the list still hidden.
